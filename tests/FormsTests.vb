@@ -34,6 +34,11 @@ Public Class FormsTests
         Pump()
     End Sub
 
+    ''' <summary>Parar, Frente, Esquerda, Fim and Parque, in the order of imagem_carregada 1 to 5.</summary>
+    Private Function SignalButtons() As Button()
+        Return {principal.bot_sin_parar, principal.bot_sin_frente, principal.bot_sin_esquerda, principal.bot_sin_fim, principal.bot_sin_parque}
+    End Function
+
     Private Shared Function Path(name As String) As String
         Return Application.StartupPath & name
     End Function
@@ -50,10 +55,9 @@ Public Class FormsTests
 
     <Fact>
     Public Sub SignalButtonsLoadNormalPictures()
-        Dim buttons = {principal.bot_sin_parar, principal.bot_sin_frente, principal.bot_sin_esquerda, principal.bot_sin_fim, principal.bot_sin_parque}
         Dim names = {"\sin_parar.jpg", "\sin_seguir_frente.jpg", "\sin_seguir_esquerda.jpg", "\sin_fim.jpg", "\sin_seguir_parque.jpg"}
         For i = 0 To 4
-            buttons(i).PerformClick()
+            SignalButtons(i).PerformClick()
             Assert.Equal(i + 1, principal.imagem_carregada)
             Assert.Equal(Path(names(i)), principal.pbox_imagem.ImageLocation)
             Pump()
@@ -63,10 +67,9 @@ Public Class FormsTests
     <Fact>
     Public Sub InvertedSignalButtonsLoadInvertedPictures()
         principal.cb_inverter.Checked = True
-        Dim buttons = {principal.bot_sin_parar, principal.bot_sin_frente, principal.bot_sin_esquerda, principal.bot_sin_fim, principal.bot_sin_parque}
         Dim names = {"\sin_parar.jpg", "\sin_seguir_frente_inv.bmp", "\sin_seguir_esquerda_inv.jpg", "\sin_fim_inv.jpg", "\sin_seguir_parque_inv.jpg"}
         For i = 0 To 4
-            buttons(i).PerformClick()
+            SignalButtons(i).PerformClick()
             Assert.Equal(Path(names(i)), principal.pbox_imagem.ImageLocation)
             Pump()
         Next
