@@ -94,8 +94,8 @@ Public Class form_princ
         form_img_inv.Show()
         form_img_inv.WindowState = FormWindowState.Maximized
         ' This always uses the inverted row, whatever cb_inverter says. Until a signal button is
-        ' clicked, imagem_carregada is 0, an entry that is never set.
-        form_img_inv.pb_img_inv.ImageLocation = Application.StartupPath + path_imagens(2, imagem_carregada)
+        ' clicked, imagem_carregada is 0, an entry that is never set, so no picture is loaded.
+        If imagem_carregada > 0 Then form_img_inv.pb_img_inv.ImageLocation = Application.StartupPath + path_imagens(2, imagem_carregada)
         form_img_inv.pb_img_inv.Width = 600
         form_img_inv.pb_img_inv.Height = 600
         ' This centers the 600x600 box. For a 1920x1080 form it gives (660, 240).

@@ -77,11 +77,14 @@ Public Class FormsTests
 
     <Fact>
     Public Sub MaximizarShowsInvertedSignalCentred()
+        principal.Maximizar.PerformClick()
+        Pump()
+        Dim full = Program.Forms.form_img_inv
+        Assert.Null(full.pb_img_inv.ImageLocation)
         principal.bot_sin_esquerda.PerformClick()
         Pump()
         principal.Maximizar.PerformClick()
         Pump()
-        Dim full = Program.Forms.form_img_inv
         Assert.True(full.Visible)
         Assert.Equal(New Size(600, 600), full.pb_img_inv.Size)
         Assert.Equal(New Point(CInt(full.Width / 2 - 300), CInt(full.Height / 2 - 300)), full.pb_img_inv.Location)
