@@ -6,7 +6,7 @@ Public Class form_princ
     ''' </summary>
     Public path_imagens(2, 5) As String
     Public imagem_carregada As Integer
-    Public a As Integer
+    Public resposta_sair As Integer
     Private Sub form_princ_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         path_imagens(1, 1) = "\sin_parar.jpg"
         path_imagens(1, 2) = "\sin_seguir_frente.jpg"
@@ -79,10 +79,9 @@ Public Class form_princ
         pbox_imagem.SizeMode = PictureBoxSizeMode.StretchImage
     End Sub
     Private Sub bot_sair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bot_sair.Click
-        a = CInt(MsgBox("Tem a certeza que deseja sair ?", MsgBoxStyle.OkCancel, "ATLAS IV"))
+        resposta_sair = MsgBox("Tem a certeza que deseja sair ?", MsgBoxStyle.OkCancel, "ATLAS IV")
 
-        ' MsgBox returns 1 for OK and 2 for Cancel.
-        If a = 1 Then
+        If resposta_sair = MsgBoxResult.Ok Then
             Me.Close()
         End If
     End Sub
