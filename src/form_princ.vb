@@ -38,7 +38,7 @@ Public Class form_princ
         var_map_des(1, 1) = 800
         var_map_des(1, 2) = 400
         ' This centers the form on the screen. For a 1920-wide screen, 1920 - 800 - 560 = 560.
-        var_map_des(1, 3) = s_width - var_map_des(1, 1) - (((s_width - var_map_des(1, 1))) / 2)
+        var_map_des(1, 3) = s_width - var_map_des(1, 1) - ((s_width - var_map_des(1, 1)) / 2)
         var_map_des(1, 4) = s_height - var_map_des(1, 2) - ((s_height - var_map_des(1, 2)) / 2)
 
         ' menu principal
@@ -56,11 +56,11 @@ Public Class form_princ
 
         '-----------------------------------------------
 
-        Me.Size = New Size(CInt(var_map_des(1, 1)), CInt(var_map_des(1, 2)))
-        Me.Location = New Point(CInt(var_map_des(1, 3)), CInt(var_map_des(1, 4)))
+        Me.Size = New Size(var_map_des(1, 1), var_map_des(1, 2))
+        Me.Location = New Point(var_map_des(1, 3), var_map_des(1, 4))
 
-        GBMenu.Size = New Size(CInt(var_map_des(2, 1)), CInt(var_map_des(2, 2)))
-        GBMenu.Location = New Point(CInt(var_map_des(2, 3)), CInt(var_map_des(2, 4)))
+        GBMenu.Size = New Size(var_map_des(2, 1), var_map_des(2, 2))
+        GBMenu.Location = New Point(var_map_des(2, 3), var_map_des(2, 4))
     End Sub
     ''' <summary>
     ''' num_imagem must be 1 to 5; a value above 5 throws IndexOutOfRangeException.
@@ -98,7 +98,7 @@ Public Class form_princ
         form_img_inv.pb_img_inv.Width = 600
         form_img_inv.pb_img_inv.Height = 600
         ' This centers the 600x600 box. For a 1920x1080 form it gives (660, 240).
-        form_img_inv.pb_img_inv.Location = New Point(CInt((form_img_inv.Width / 2) - 300), CInt((form_img_inv.Height / 2) - 300))
+        form_img_inv.pb_img_inv.Location = New Point((form_img_inv.Width / 2) - 300, (form_img_inv.Height / 2) - 300)
         form_img_inv.pb_img_inv.SizeMode = PictureBoxSizeMode.StretchImage
     End Sub
 
